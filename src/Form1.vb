@@ -533,7 +533,40 @@ Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Buys the number of shares typed in TextBox1, by the same rule as the lots of ten and one
+    ''' hundred. Text that is not a whole number of at least 1 only shows a message.
+    ''' </summary>
     Private Sub Btnbuymany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnbuymany.Click
+        ' Slots follow the ComboBox1 item order, so Gold (index 0) is slot 1. Nothing chosen gives 0.
+        Dim A As Integer = ComboBox1.SelectedIndex + 1
+        Dim amount As Integer
+        If A >= 1 Then
+            If Integer.TryParse(TextBox1.Text, amount) = False OrElse amount < 1 Then
+                MsgBox("Enter a Whole Number of Stocks to Buy")
+                Exit Sub
+            End If
+            buyprice = currentprice(A) * amount
+            If cash < buyprice Then
+                MsgBox("Insuffient Funds Available")
+            End If
+            If cash >= buyprice Then
+                cash = cash - buyprice
+                LblCash.Text = "Cash: " & "£" & cash.ToString("#.00")
+                currentowned(A) = currentowned(A) + amount
+                Lblownedarray()
+                Lblowned(A).Text = currentowned(A)
+            End If
+        End If
+    End Sub
 
+    ''' <summary>
+    ''' Ends the game: sells every holding at today's prices, shows the final cash and closes the
+    ''' window.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Btnsellsellsell_Click(sender, e)
+        MsgBox("Final Cash: " & "£" & cash.ToString("#.00"))
+        Me.Close()
     End Sub
 End Class
