@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Main game window. Holds the cash balance and the price and holding for each of six assets, and
-''' handles the day, buy and sell buttons.
+''' handles the day, buy, sell and retire buttons.
 ''' </summary>
 Public Class Form1
     ''' <summary>
@@ -29,8 +29,8 @@ Public Class Form1
     ''' </summary>
     Dim Lblprice(6) As Label
     ''' <summary>
-    ''' These entries stay Nothing until Lblownedarray runs. The handlers below write to Lblowned1
-    ''' to Lblowned6 directly.
+    ''' These entries stay Nothing until Lblownedarray runs, as Buy Many does. The other handlers
+    ''' write to Lblowned1 to Lblowned6 directly.
     ''' </summary>
     Dim Lblowned(6) As Label
 
